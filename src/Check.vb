@@ -3,13 +3,13 @@
 ''' </summary>
 Public Class Check
 
-    Dim masterRadioIP As String = "169.254.4.11"
+    ReadOnly masterRadioIP As String = My.Settings.MasterRadioIP
     ''' <summary>
     ''' Each scan pings and then connects to the same address, so changing one changes both steps.
     ''' </summary>
-    Dim masterTelIP As String = "169.254.3.11"
-    Dim remoteRadioIP As String = "169.254.2.11"
-    Dim remoteTelIP As String = "169.254.1.11"
+    ReadOnly masterTelIP As String = My.Settings.MasterTelIP
+    ReadOnly remoteRadioIP As String = My.Settings.RemoteRadioIP
+    ReadOnly remoteTelIP As String = My.Settings.RemoteTelIP
     Dim user As String = "admin"
     ''' <summary>
     ''' Used for both radio SSH logins and both telephone unit logins.

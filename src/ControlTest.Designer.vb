@@ -22,9 +22,9 @@ Partial Class ControlTest
     'Не изменяйте ее в редакторе исходного кода.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Led1 = New TUtil.Led()
-        Me.GR = New TUtil.VLinearGaugeGGYR()
-        Me.RG = New TUtil.VLinearGaugeRRYG()
+        Me.Led1 = New Global.TUtil.Led()
+        Me.GR = New Global.TUtil.VLinearGaugeGGYR()
+        Me.RG = New Global.TUtil.VLinearGaugeRRYG()
         Me.SuspendLayout()
         '
         'Led1

@@ -3,16 +3,16 @@ Imports TUtil.Util
 
 Public Class ExploreStatistics
 
-    Private masterRadioIP As String = "169.254.4.11"
-    Private remoteRadioIP As String = "169.254.2.11"
+    Private ReadOnly masterRadioIP As String = My.Settings.MasterRadioIP
+    Private ReadOnly remoteRadioIP As String = My.Settings.RemoteRadioIP
 
     Private user As String = "admin"
     Private pass As String = "YOUR_RADIO_PASSWORD"
 
     Private radioPrompt As String = "#"
 
-    Private WithEvents MasterRadioSSH As SSH
-    Private WithEvents RemoteRadioSSH As SSH
+    Private WithEvents MasterRadioSSH As WeOnlyDo.Client.SSH
+    Private WithEvents RemoteRadioSSH As WeOnlyDo.Client.SSH
 
     Private masterDone As Boolean
     Private remoteDone As Boolean
@@ -20,8 +20,8 @@ Public Class ExploreStatistics
     Private Sub Install_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Assigning the WithEvents fields attaches the Handles methods below, so events are only
         ' wired after the form has loaded.
-        Me.MasterRadioSSH = New SSH
-        Me.RemoteRadioSSH = New SSH
+        Me.MasterRadioSSH = New WeOnlyDo.Client.SSH
+        Me.RemoteRadioSSH = New WeOnlyDo.Client.SSH
     End Sub
 
     Private Sub Install_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
@@ -78,8 +78,8 @@ Public Class ExploreStatistics
 
     End Sub
 
-    Delegate Sub ConnectedCallbackMasterRadioSSH(ByVal Sender As Object, ByVal Args As SSH.ConnectedArgs)
-    Private Sub MasterRadioSSH_ConnectedEvent(ByVal Sender As Object, ByVal Args As SSH.ConnectedArgs) Handles MasterRadioSSH.ConnectedEvent
+    Delegate Sub ConnectedCallbackMasterRadioSSH(ByVal Sender As Object, ByVal Args As WeOnlyDo.Client.SSH.ConnectedArgs)
+    Private Sub MasterRadioSSH_ConnectedEvent(ByVal Sender As Object, ByVal Args As WeOnlyDo.Client.SSH.ConnectedArgs) Handles MasterRadioSSH.ConnectedEvent
         'used to set the text from multiple threads
         If TextBox1.InvokeRequired Then
             ' Re-enters this method on the UI thread with the same sender and args.
@@ -229,8 +229,8 @@ Public Class ExploreStatistics
 
     End Sub
 
-    Delegate Sub ConnectedCallbackRemoteRadioSSH(ByVal Sender As Object, ByVal Args As SSH.ConnectedArgs)
-    Private Sub RemoteRadioSSH_ConnectedEvent(ByVal Sender As Object, ByVal Args As SSH.ConnectedArgs) Handles RemoteRadioSSH.ConnectedEvent
+    Delegate Sub ConnectedCallbackRemoteRadioSSH(ByVal Sender As Object, ByVal Args As WeOnlyDo.Client.SSH.ConnectedArgs)
+    Private Sub RemoteRadioSSH_ConnectedEvent(ByVal Sender As Object, ByVal Args As WeOnlyDo.Client.SSH.ConnectedArgs) Handles RemoteRadioSSH.ConnectedEvent
         'used to set the text from multiple threads
         If TextBox1.InvokeRequired Then
             Dim d As New ConnectedCallbackRemoteRadioSSH(AddressOf RemoteRadioSSH_ConnectedEvent)

@@ -1,9 +1,9 @@
 Public Class ExploreTiming
 
-    Private Const masterRadioIP As String = "169.254.4.11"
-    Private Const remoteRadioIP As String = "169.254.2.11"
-    Private Const masterTelIP As String = "169.254.3.11"
-    Private Const remoteTelIP As String = "169.254.1.11"
+    Private ReadOnly masterRadioIP As String = My.Settings.MasterRadioIP
+    Private ReadOnly remoteRadioIP As String = My.Settings.RemoteRadioIP
+    Private ReadOnly masterTelIP As String = My.Settings.MasterTelIP
+    Private ReadOnly remoteTelIP As String = My.Settings.RemoteTelIP
 
     Private Const radioUser As String = "admin"
     Private Const radiopass As String = "<radio-password>"
@@ -72,7 +72,7 @@ Public Class ExploreTiming
 
             ' Val reads the leading digits of the count box and gives 0 when there are none. For
             ' example, "12x" sends "ping -c 12" and "abc" sends "ping -c 0".
-            str = SSH.MasterRadio.SendCommand("ping -c " & Val(MasterRadioToRemoteRadioCount.Text).ToString() & " 169.254.2.11")
+            str = SSH.MasterRadio.SendCommand("ping -c " & Val(MasterRadioToRemoteRadioCount.Text).ToString() & " " & remoteRadioIP)
 
             ' Everything from the first "XS5" to the end of the reply is cut off. The reply must
             ' contain "XS5": otherwise IndexOf returns -1 and Remove throws.
@@ -107,7 +107,7 @@ Public Class ExploreTiming
 
             firstConnect = SSH.RemoteRadio.Connect(remoteRadioIP, radioUser, radiopass, radioPrompt)
 
-            str = SSH.RemoteRadio.SendCommand("ping -c " & Val(RemoteRadioToMasterRadioCount.Text).ToString() & " 169.254.4.11")
+            str = SSH.RemoteRadio.SendCommand("ping -c " & Val(RemoteRadioToMasterRadioCount.Text).ToString() & " " & masterRadioIP)
 
             str = str.Remove(str.IndexOf("XS5"), str.Length - str.IndexOf("XS5"))
             str = str.Replace(masterRadioIP, "Master Radio")
@@ -141,7 +141,7 @@ Public Class ExploreTiming
 
             SSH.MasterRadio.Connect(masterRadioIP, radioUser, radiopass, radioPrompt)
 
-            str = SSH.MasterRadio.SendCommand("speedicmp 169.254.2.11")
+            str = SSH.MasterRadio.SendCommand("speedicmp " & remoteRadioIP)
 
             ' The keys "min: ", "average: " and "max: " must match the speedicmp reply text, and
             ' each value ends at the next space. The Mbps labels on the form assume that unit.
@@ -174,7 +174,7 @@ Public Class ExploreTiming
 
             SSH.RemoteRadio.Connect(remoteRadioIP, radioUser, radiopass, radioPrompt)
 
-            str = SSH.RemoteRadio.SendCommand("speedicmp 169.254.4.11")
+            str = SSH.RemoteRadio.SendCommand("speedicmp " & masterRadioIP)
 
             RemoteToMasterMin.Text = Util.InfoFromString(str, "min: ", " ")
             RemoteToMasterAvg.Text = Util.InfoFromString(str, "average: ", " ")

@@ -16,7 +16,7 @@ Partial Public Class HT503
             Dim cleanString As String = String.Empty
             ' Each run of control characters or bytes 0x7F to 0xFF becomes a single space. For
             ' example "A" + CrLf + "B" becomes "A B".
-            Dim removeANSI As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex("[\x00-\x1F\x7F-\xFF]+", Text.RegularExpressions.RegexOptions.Compiled)
+            Dim removeANSI As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex("[\x00-\x1F\x7F-\xFF]+", System.Text.RegularExpressions.RegexOptions.Compiled)
             Log.Add("> " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString() + ControlChars.CrLf)
             Try
                 cleanString = removeANSI.Replace(instring, " ")

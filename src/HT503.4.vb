@@ -57,6 +57,26 @@ Partial Public Class HT503
                     End Try
                 End Set
             End Property
+
+            ''' <summary>
+            ''' Starts the upgrade on the adapter of the open telnet session unless it already runs
+            ''' newVersion, as UpgradeFirmware skips a current version.
+            ''' </summary>
+            Public Shared Sub Version(ByVal newVersion)
+                Log.Add("> " & Reflection.MethodInfo.GetCurrentMethod.Name.ToString & vbCrLf)
+                Try
+                    If Status.Version <> newVersion Then
+                        Start(Telnet.wodTelnet.Hostname)
+                    Else
+                        Log.Add("Firmware Upgrade Skipped - Version is Current: " & newVersion.ToString & vbCrLf)
+                    End If
+                Catch ex As Exception
+                    Log.Add("ERROR " & Reflection.MethodInfo.GetCurrentMethod.Name.ToString & vbCrLf)
+                    Log.Add(ex.StackTrace & vbCrLf)
+                Finally
+                    Log.Add("< " & Reflection.MethodInfo.GetCurrentMethod.Name.ToString & vbCrLf)
+                End Try
+            End Sub
         End Class
     End Class
 End Class

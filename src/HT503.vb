@@ -10,11 +10,11 @@ Partial Public Class HT503
 
     Friend WithEvents Label29 As System.Windows.Forms.Label
 
-    Private WithEvents TelnetEvent As SSH
+    Private WithEvents TelnetEvent As WeOnlyDo.Client.SSH
 
 #Region "Events"
 
-    Private Sub HT503_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HT503_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Log.Show()
     End Sub
 
@@ -443,7 +443,7 @@ Partial Public Class HT503
 
             Try
                 ' Any exception while reading the state is reported as not connected.
-                If Telnet.wodTelnet.State = SSH.States.Connected Then
+                If Telnet.wodTelnet.State = WeOnlyDo.Client.SSH.States.Connected Then
                     Log.Add("Telnet Connected" & vbNewLine)
                     Return True
                 Else

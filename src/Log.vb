@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class Log
 
-    Private defaultDirectory As String = "c:\valmezo\log\"
+    Private defaultDirectory As String = "c:/valmezo/log/"
     Private tempFilename As String = "RunLog.txt"
     ''' <summary>
     ''' This name is built once when the form is created, so every save suggests the same timestamp.

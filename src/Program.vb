@@ -11,10 +11,10 @@ Public Class Program
     ''' Each device has a fixed link-local address. The radios and adapters differ only in the third
     ''' octet.
     ''' </summary>
-    Const masterRadioIP As String = "169.254.4.11"
-    Const masterTelIP As String = "169.254.3.11"
-    Const remoteRadioIP As String = "169.254.2.11"
-    Const remoteTelIP As String = "169.254.1.11"
+    ReadOnly masterRadioIP As String = My.Settings.MasterRadioIP
+    ReadOnly masterTelIP As String = My.Settings.MasterTelIP
+    ReadOnly remoteRadioIP As String = My.Settings.RemoteRadioIP
+    ReadOnly remoteTelIP As String = My.Settings.RemoteTelIP
 
     ''' <summary>
     ''' A /16 mask covers all of 169.254.x.x, which holds the host and all four devices.
