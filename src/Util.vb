@@ -44,14 +44,15 @@ Public Module Util
     End Sub
 
     ''' <summary>
-    ''' Pings ip at most tries times, seconds apart, and returns as soon as it answers.
+    ''' Waits seconds, then pings ip, at most tries times, and returns as soon as it answers.
     ''' </summary>
     Public Sub WaitForPingFrom(ByVal ip As Object, ByVal seconds As Double, ByVal tries As Integer)
         WaitOnPing(ip, seconds, tries, True)
     End Sub
 
     ''' <summary>
-    ''' Pings ip at most tries times, seconds apart, and returns as soon as a ping goes unanswered.
+    ''' Waits seconds, then pings ip, at most tries times, and returns as soon as a ping goes
+    ''' unanswered.
     ''' </summary>
     Public Sub WaitWhilePingFrom(ByVal ip As Object, ByVal seconds As Double, ByVal tries As Integer)
         WaitOnPing(ip, seconds, tries, False)
@@ -61,12 +62,12 @@ Public Module Util
         Log.Add("> " & If(answered, "WaitForPingFrom ", "WaitWhilePingFrom ") & CStr(ip) & vbCrLf)
         Try
             For i As Integer = 1 To tries
+                Wait(seconds)
                 If Ping(ip) = answered Then
                     Log.Add(CStr(ip) & If(answered, " answered", " stopped answering") & vbCrLf)
                     Return
                 End If
                 Log.Add(".")
-                If i < tries Then Wait(seconds)
             Next
             Log.Add(CStr(ip) & If(answered, " did not answer", " still answers") & " after " & tries & " tries" & vbCrLf)
         Finally

@@ -123,13 +123,14 @@ Friend Module App
 
     Public ReadOnly Property Settings As MySettings
         Get
+            If mainWindow Is Nothing Then Start()
             Return MySettings.Default
         End Get
     End Property
 
     Private Sub CloseDialogs()
         For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal AndAlso f.GetType().Name.Contains("MessageBox") Then
+            If f.Modal AndAlso f IsNot mainWindow Then
                 SyncLock Messages
                     ' Mono's message box draws its text itself and keeps it in msgbox_text.
                     Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -146,7 +147,9 @@ Friend Module App
     Public Function Logged(ByVal action As Action) As String
         Dim before As Integer = Ui(Function() Forms.Log.RichTextBox1.TextLength)
         Ui(action)
-        Return Ui(Function() Forms.Log.RichTextBox1.Text.Substring(before))
+        Dim text As String = Ui(Function() Forms.Log.RichTextBox1.Text.Substring(before))
+        Console.WriteLine(text)
+        Return text
     End Function
 
 End Module

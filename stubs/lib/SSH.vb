@@ -81,6 +81,7 @@ Namespace WeOnlyDo.Client
         Private client As SshClient
         Private shell As ShellStream
         Private exec As SshCommand
+        Private execRun As IAsyncResult
         Private input As Stream
         Private tcp As TcpClient
         Private tcpStream As NetworkStream
@@ -134,7 +135,7 @@ Namespace WeOnlyDo.Client
             _state = States.Authenticated
             If Not String.IsNullOrEmpty(Command) Then
                 exec = client.CreateCommand(Command.TrimEnd(ControlChars.Cr, ControlChars.Lf))
-                exec.BeginExecute()
+                execRun = exec.BeginExecute()
                 input = exec.CreateInputStream()
                 StartReader(exec.OutputStream, False)
             Else
@@ -210,6 +211,8 @@ Namespace WeOnlyDo.Client
         Public Sub Disconnect(Optional ByVal ignoreErrors As Boolean = False)
             _state = States.Disconnected
             Try
+                ' A command whose input has ended is let finish (scp -t writes its file) first.
+                If exec IsNot Nothing AndAlso input Is Nothing Then execRun.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(Timeout))
                 If tcp IsNot Nothing Then tcp.Close()
                 If shell IsNot Nothing Then shell.Dispose()
                 If exec IsNot Nothing Then exec.Dispose()
