@@ -43,7 +43,7 @@ Public Class BuildTools
 
         Dim intf As String = String.Empty
         ' Despite its name, this holds a dotted address, and it is what Reset receives.
-        Dim ipHex As String = "192.168.2.1"
+        Dim ipHex As String = My.Settings.ForcedResetIP
 
         Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
         Try

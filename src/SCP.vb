@@ -56,13 +56,13 @@ Public Class SCP
 		Dim fileName As String
 		Dim Base As String
 		fileLength = FileLen(localfile)
-		fileName = localfile
+		fileName = System.IO.Path.GetFileName(localfile)
 		Base = InStr(1, fileName, "\")
 		If Base > 0 Then
 			fileName = Mid(fileName, Base + 1)
 		End If
 		' SCP header: mode, byte count, name. "c:\WS5-v3.6.1.bin" of 1000 bytes gives "C0644 1000
-		' WS5-v3.6.1.bin"; only the text after the first backslash is kept.
+		' WS5-v3.6.1.bin"; only the file name is kept, as scp takes no path there.
 		fileName = "C0644 " + fileLength.ToString + " " + fileName + vbLf
 
 		wodSSH1.Send(fileName)

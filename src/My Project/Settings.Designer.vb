@@ -62,6 +62,15 @@ Namespace My
                 Return CType(Me("RemoteTelIP"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("192.168.2.1")>  _
+        Public ReadOnly Property ForcedResetIP() As String
+            Get
+                Return CType(Me("ForcedResetIP"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
