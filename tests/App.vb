@@ -147,9 +147,7 @@ Friend Module App
     Public Function Logged(ByVal action As Action) As String
         Dim before As Integer = Ui(Function() Forms.Log.RichTextBox1.TextLength)
         Ui(action)
-        Dim text As String = Ui(Function() Forms.Log.RichTextBox1.Text.Substring(before))
-        Console.WriteLine(text)
-        Return text
+        Return Ui(Function() Forms.Log.RichTextBox1.Text.Substring(before))
     End Function
 
 End Module

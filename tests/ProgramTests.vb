@@ -74,6 +74,20 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub TelFactoryUploadSendsTheChosenFactoryFile()
+        Dim tel As String = "tel-" & Settings.MasterTelIP
+        Dim log As String = Logged(Sub()
+                                       Forms.Program.cbMasterTelFactory.Text = "Modem"
+                                       Forms.Program.btnMasterTelFactory.PerformClick()
+                                   End Sub)
+        Assert.Contains("Beep: success", log)
+        Dim data As Byte() = IO.File.ReadAllBytes(Path.Combine(Environment.GetEnvironmentVariable("SITE_DIR"), tel, "cfg" & DeviceState(tel, "mac").Replace(":", "")))
+        Dim body As String = Text.Encoding.ASCII.GetString(data, 16, data.Length - 16)
+        Assert.Contains("P9=169&P10=254&P11=3&P12=11&", body)
+        Assert.Contains("&P228=1&", body)
+    End Sub
+
+    <Fact>
     Public Sub TelCustomUploadLeavesTheEncodedConfigOnTheAdapter()
         Dim tel As String = "tel-" & Settings.RemoteTelIP
         Dim octets As String() = Settings.RemoteTelIP.Split("."c)
