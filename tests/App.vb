@@ -113,6 +113,16 @@ Friend Module App
     End Sub
 
     ''' <summary>
+    ''' Waits until a device that restarts (reset, reboot) is back on the network.
+    ''' </summary>
+    Public Sub AwaitRestart(ByVal ip As String)
+        Dim until As DateTime = Now.AddSeconds(20)
+        Do Until Global.TUtil.Util.Ping(ip) OrElse Now > until
+            Thread.Sleep(500)
+        Loop
+    End Sub
+
+    ''' <summary>
     ''' A value of a device stand-in's state file (stubs/site keeps them under SITE_DIR).
     ''' </summary>
     Public Function DeviceState(ByVal device As String, ByVal file As String, Optional ByVal key As String = Nothing) As String

@@ -70,6 +70,7 @@ Public Class BuildTests
                                        Forms.BuildTools.ForcedResetIP.Text = Settings.MasterTelIP
                                        Forms.BuildTools.Button5.PerformClick()
                                    End Sub)
+        AwaitRestart(Settings.MasterTelIP)
         Assert.Contains("set 88 0", log)
         Assert.Equal(DeviceState(tel, "factory"), DeviceState(tel, "config"))
         Assert.Equal("Forced Reset...done", Ui(Function() Forms.TUtil.Status.Text))

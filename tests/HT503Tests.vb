@@ -67,6 +67,7 @@ Public Class HT503Tests
                Forms.HT503.TextBox34.Text = Settings.RemoteTelIP
                Forms.HT503.Button28.PerformClick()
            End Sub)
+        AwaitRestart(Settings.RemoteTelIP)
         Assert.Equal(DeviceState(tel, "factory"), DeviceState(tel, "config"))
     End Sub
 
