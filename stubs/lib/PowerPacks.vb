@@ -61,7 +61,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Private _borderColor As Color = Color.Black
         Private _borderWidth As Integer = 1
 
-        Public Property Parent As ShapeContainer
+        Friend Property Parent As ShapeContainer
         Public Property Name As String
         Public Property Anchor As AnchorStyles
 

@@ -57,7 +57,7 @@ Namespace WeOnlyDo.Client
         Public Property Blocking As Boolean
         Public Property AllocatePty As Boolean = True
         ' Seconds that WaitFor and Execute wait for their text.
-        Public Property Timeout As Integer = 30
+        Private Timeout As Integer = 30
 
         Private _state As States = States.Disconnected
         Public ReadOnly Property State As States

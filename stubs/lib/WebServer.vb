@@ -14,7 +14,7 @@ Namespace WeOnlyDo.Server
 
         Public Property LicenseKey As String
         Public Property DocumentRoot As String = ""
-        Public Property Port As Integer = 80
+        Private Const Port As Integer = 80
 
         Private listener As TcpListener
 
