@@ -126,9 +126,20 @@ Friend Module App
     ''' A value of a device stand-in's state file (stubs/site keeps them under SITE_DIR).
     ''' </summary>
     Public Function DeviceState(ByVal device As String, ByVal file As String, Optional ByVal key As String = Nothing) As String
-        Dim text As String = IO.File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("SITE_DIR"), device, file))
+        Dim text As String = IO.File.ReadAllText(DevicePath(device, file))
         If key Is Nothing Then Return text.Trim()
         Return text.Split(ControlChars.Lf).First(Function(l) l.StartsWith(key & "=")).Substring(key.Length + 1).Trim()
+    End Function
+
+    Public Function DevicePath(ByVal device As String, ByVal file As String) As String
+        Return Path.Combine(Environment.GetEnvironmentVariable("SITE_DIR"), device, file)
+    End Function
+
+    ''' <summary>
+    ''' The cfg&lt;MAC&gt; file an adapter stand-in fetched at its last restart.
+    ''' </summary>
+    Public Function FetchedConfig(ByVal tel As String) As String
+        Return DevicePath(tel, "cfg" & DeviceState(tel, "mac").Replace(":", ""))
     End Function
 
     Public ReadOnly Property Settings As MySettings

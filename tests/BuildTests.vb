@@ -41,7 +41,7 @@ Public Class BuildTests
         Directory.CreateDirectory(folder)
         Dim octets As String() = Settings.RemoteTelIP.Split("."c)
         IO.File.WriteAllText(folder & "Phone Modem.txt", String.Format("P9={0}{4}P10={1}{4}P11={2}{4}P12={3}{4}P228=1{4}", octets(0), octets(1), octets(2), octets(3), vbLf))
-        IO.File.Delete(Path.Combine(Environment.GetEnvironmentVariable("SITE_DIR"), tel, "cfg" & DeviceState(tel, "mac").Replace(":", "")))
+        IO.File.Delete(FetchedConfig(tel))
         Profile(Sub(p)
                     p.HT503FwrDeviceIP.Text = Settings.RemoteTelIP
                     p.HT503FwrFilePath.Text = folder
@@ -56,14 +56,14 @@ Public Class BuildTests
                                        Forms.BuildConfig.btnProgramPhoneTel.PerformClick()
                                    End Sub)
         Assert.Contains("Firmware Upgrade Skipped", log)
-        Dim data As Byte() = IO.File.ReadAllBytes(Path.Combine(Environment.GetEnvironmentVariable("SITE_DIR"), tel, "cfg" & DeviceState(tel, "mac").Replace(":", "")))
+        Dim data As Byte() = IO.File.ReadAllBytes(FetchedConfig(tel))
         Assert.Contains("&P228=1&gnkey=0b82", Text.Encoding.ASCII.GetString(data))
     End Sub
 
     <Fact>
     Public Sub ForcedResetUnlocksAndRestoresTheAdapter()
         Dim tel As String = "tel-" & Settings.MasterTelIP
-        Dim config As String = Path.Combine(Environment.GetEnvironmentVariable("SITE_DIR"), tel, "config")
+        Dim config As String = DevicePath(tel, "config")
         IO.File.WriteAllLines(config, IO.File.ReadAllLines(config).Where(Function(l) Not l.StartsWith("88=")).Concat({"88=1", "207=10.0.0.9"}))
         Dim log As String = Logged(Sub()
                                        Forms.TUtil.tsBuildTools.PerformClick()

@@ -62,7 +62,7 @@ Public Class HT503Tests
 
     <Fact>
     Public Sub ResetRestoresTheFactoryValues()
-        IO.File.AppendAllText(Path.Combine(Environment.GetEnvironmentVariable("SITE_DIR"), tel, "config"), "207=10.0.0.9" & vbLf & "238=0" & vbLf)
+        IO.File.AppendAllText(DevicePath(tel, "config"), "207=10.0.0.9" & vbLf & "238=0" & vbLf)
         Ui(Sub()
                Forms.HT503.TextBox34.Text = Settings.RemoteTelIP
                Forms.HT503.Button28.PerformClick()
