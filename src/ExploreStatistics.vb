@@ -158,7 +158,7 @@ Public Class ExploreStatistics
         End If
     End Sub
 
-    Private Sub MasterRadioReset()
+    Private Sub MasterRadioReset() Handles btnReset.Click
         Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
         Try
             MasterLanRxBytes.Text = String.Empty
@@ -302,7 +302,7 @@ Public Class ExploreStatistics
         End If
     End Sub
 
-    Private Sub RemoteRadioReset()
+    Private Sub RemoteRadioReset() Handles Button1.Click
         Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
         Try
             RemoteLanRxBytes.Text = String.Empty

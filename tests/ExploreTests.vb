@@ -53,4 +53,18 @@ Public Class ExploreTests
         Assert.True(Ui(Function() Forms.ExploreStatistics.btnMasterUpdate.Enabled))
     End Sub
 
+    <Fact>
+    Public Sub ResetEmptiesOnlyItsRadiosCounters()
+        Ui(Sub()
+               Forms.TUtil.tsExploreStatistics.PerformClick()
+               Forms.ExploreStatistics.btnMasterUpdate.PerformClick()
+               Forms.ExploreStatistics.btnRemoteUpdate.PerformClick()
+               Forms.ExploreStatistics.btnReset.PerformClick()
+           End Sub)
+        Assert.Equal("", Ui(Function() Forms.ExploreStatistics.MasterWlanRxBytes.Text))
+        Assert.Matches("^[0-9]+$", Ui(Function() Forms.ExploreStatistics.RemoteWlanRxBytes.Text))
+        Ui(Sub() Forms.ExploreStatistics.Button1.PerformClick())
+        Assert.Equal("", Ui(Function() Forms.ExploreStatistics.RemoteLanTxErrors.Text))
+    End Sub
+
 End Class

@@ -1,6 +1,8 @@
 ' Stand-in for the Visual Basic PowerPacks shapes (Microsoft.VisualBasic.PowerPacks), which are not
-' to be had here: a ShapeContainer control that paints its ovals and lines, last added at the back,
-' and repaints whenever a shape changes, with the members TUtil's designers and controls set.
+' to be had here: a ShapeContainer control whose ovals and lines, last added at the back, are painted
+' on its parent and on the controls below it, and repainted whenever a shape changes, with the
+' members TUtil's designers and controls set. The container itself stays hidden: under Mono a
+' control hides the sibling controls it overlaps, transparent or not.
 Imports System.Drawing.Drawing2D
 
 Namespace Microsoft.VisualBasic.PowerPacks
@@ -23,19 +25,48 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Inherits Control
 
         Public ReadOnly Property Shapes As New ShapeCollection(Me)
+        ' The size the designer gave, before any scaling.
+        Private designSize As Size
 
         Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint, True)
-            BackColor = Color.Transparent
-            Dock = DockStyle.Fill
+            Visible = False
         End Sub
 
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent Is Nothing Then Return
+            AddHandler Parent.Paint, AddressOf PaintOn
+            AddHandler Parent.ControlAdded, Sub(sender, added) AddHandler added.Control.Paint, AddressOf PaintOn
+            For Each sibling As Control In Parent.Controls
+                AddHandler sibling.Paint, AddressOf PaintOn
+            Next
+        End Sub
+
+        Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+            If designSize.IsEmpty Then designSize = Size
+            MyBase.ScaleControl(factor, specified)
+        End Sub
+
+        ' As a container docked in its parent: the shapes keep the designer's coordinates and are
+        ' drawn stretched over the parent's display area.
+        Private Sub PaintOn(ByVal sender As Object, ByVal e As PaintEventArgs)
+            Dim target As Control = CType(sender, Control)
+            If target IsNot Parent AndAlso (target.Parent IsNot Parent OrElse Parent.Controls.GetChildIndex(target) <= Parent.Controls.GetChildIndex(Me)) Then Return
+            Dim area As Rectangle = Parent.DisplayRectangle
+            Dim design As Size = If(designSize.IsEmpty, Size, designSize)
+            If target IsNot Parent Then area.Offset(-target.Left, -target.Top)
+            Dim state = e.Graphics.Save()
             e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
+            e.Graphics.TranslateTransform(area.X, area.Y)
+            e.Graphics.ScaleTransform(CSng(area.Width / design.Width), CSng(area.Height / design.Height))
             For i As Integer = Shapes.Count - 1 To 0 Step -1
                 Shapes(i).Paint(e.Graphics)
             Next
+            e.Graphics.Restore(state)
+        End Sub
+
+        Friend Sub Repaint()
+            If Parent IsNot Nothing Then Parent.Invalidate(True)
         End Sub
     End Class
 
@@ -53,7 +84,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
                 item.Parent = owner
                 Add(item)
             Next
-            owner.Invalidate()
+            owner.Repaint()
         End Sub
     End Class
 
@@ -86,7 +117,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Property
 
         Protected Sub Changed()
-            If Parent IsNot Nothing Then Parent.Invalidate()
+            If Parent IsNot Nothing Then Parent.Repaint()
         End Sub
 
         Friend MustOverride Sub Paint(ByVal g As Graphics)
