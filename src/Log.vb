@@ -43,6 +43,10 @@ Public Class Log
                 ' normal
             Else
 
+                ' Mono's stack traces end in a space; where a wrapped line ends in a space before
+                ' CR LF, Mono's RichTextBox splits CR from LF and can no longer save or read its lines.
+                Text = Text.Replace(" " & vbCrLf, vbCrLf)
+
                 ' --- increment alignment padding for "begin indicators"
                 If Text.StartsWith(">") Then
                     ' The line break is removed so the timestamp lands on the same line, and one

@@ -3,12 +3,27 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub RunLogIsSavedEncrypted()
-        Ui(Sub() Forms.Log.Add("run log check" & vbCrLf))
-        Ui(Sub() Forms.Log.SaveLogEncrypted())
+        ' An error's stack trace as the log's last line, wrapped at any width of the Log screen.
+        Ui(Sub()
+               Forms.TUtil.tsRepair.PerformClick()
+               Forms.Repair.btnHT503.PerformClick()
+               Forms.TUtil.tsLogShow.PerformClick()
+           End Sub)
+        For width As Integer = 480 To 520 Step 2
+            Ui(Sub() Forms.Log.Width = width)
+            Ui(Sub()
+                   Forms.Log.Button3.PerformClick()
+                   Forms.Log.Add("run log check" & vbCrLf)
+                   Forms.HT503.Button20.PerformClick()
+                   Forms.Log.SaveLogEncrypted()
+               End Sub)
+        Next
         Dim saved As String = New DirectoryInfo("c:/valmezo/log").GetFiles("Run Log - *.ttxt").OrderBy(Function(f) f.LastWriteTime).Last().FullName
         Assert.DoesNotContain("run log check", IO.File.ReadAllText(saved))
         Ui(Sub() Forms.Encryption.DecryptFile(saved, "runlog.rtf"))
         Assert.Contains("run log check", IO.File.ReadAllText("runlog.rtf"))
+        Assert.Contains("ERROR StopServer", IO.File.ReadAllText("runlog.rtf"))
+        Assert.Contains("at TUtil.HTTP.StopServer", IO.File.ReadAllText("runlog.rtf"))
         Assert.False(IO.File.Exists("c:/valmezo/log/RunLog.txt"))
     End Sub
 
