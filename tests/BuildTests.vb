@@ -58,6 +58,7 @@ Public Class BuildTests
         Assert.Contains("Firmware Upgrade Skipped", log)
         Dim data As Byte() = IO.File.ReadAllBytes(FetchedConfig(tel))
         Assert.Contains("&P228=1&gnkey=0b82", Text.Encoding.ASCII.GetString(data))
+        Assert.Equal("1", DeviceState(tel, "config", "228"))
     End Sub
 
     <Fact>

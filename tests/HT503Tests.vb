@@ -61,6 +61,39 @@ Public Class HT503Tests
     End Sub
 
     <Fact>
+    Public Sub UnsetKeyReadsEmptyAndLaterReadsStayInStep()
+        Ui(Sub()
+               Dim h = Forms.HT503
+               h.TextBox22.Text = ""
+               h.Button24.PerformClick()
+               h.TextBox28.Text = "old"
+               h.Button25.PerformClick()
+               h.Button3.PerformClick()
+           End Sub)
+        Assert.Equal("", Ui(Function() Forms.HT503.TextBox28.Text))
+        Assert.Equal(DeviceState(tel, "version"), Ui(Function() Forms.HT503.TextBox10.Text))
+    End Sub
+
+    <Fact>
+    Public Sub UpgradeFirmwareBootsTheImageOfTheNewVersion()
+        Dim folder As String = Path.GetFullPath("firmware") & "/"
+        Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(folder & "ht503fw.bin", "HT503 image 1.0.9.9")
+        Ui(Sub()
+               Dim h = Forms.HT503
+               h.TextBox29.Text = "169.254.0.1"
+               h.TextBox27.Text = Settings.RemoteTelIP
+               h.TextBox26.Text = "admin"
+               h.TextBox25.Text = folder
+               h.TextBox24.Text = "1.0.9.9"
+               h.Button21.PerformClick()
+               h.Button5.PerformClick()
+               h.Button3.PerformClick()
+           End Sub)
+        Assert.Equal("1.0.9.9", Ui(Function() Forms.HT503.TextBox10.Text))
+    End Sub
+
+    <Fact>
     Public Sub ResetRestoresTheFactoryValues()
         IO.File.AppendAllText(DevicePath(tel, "config"), "207=10.0.0.9" & vbLf & "238=0" & vbLf)
         Ui(Sub()

@@ -23,7 +23,22 @@ Public Class NetworkTests
                                    End Sub)
         Assert.Contains("12 sent", log)
         Assert.Contains("4 responses", log)
-        Assert.Contains(Settings.MasterRadioIP & vbTab & "00-00-00-00-00-00", log)
+        Assert.Contains(Settings.MasterRadioIP & vbTab & DeviceState("radio-" & Settings.MasterRadioIP, "mac").Replace(":", "-") & vbCrLf, log)
+        Assert.Contains(Settings.RemoteTelIP & vbTab & DeviceState("tel-" & Settings.RemoteTelIP, "mac").Replace(":", "-") & vbCrLf, log)
+    End Sub
+
+    <Fact>
+    Public Sub PingRangeOverTheLinkLocalRangeEnds()
+        ' Each third octet of the screen's default range (169.254.0.0 to 169.254.4.30): under Mono
+        ' the program's low-memory check waits a second a ping, so the whole range takes minutes.
+        Dim log As String = Logged(Sub()
+                                       Dim n = Forms.Network
+                                       n.TextBoxStart1.Text = "169" : n.TextBoxStart2.Text = "254" : n.TextBoxStart3.Text = "0" : n.TextBoxStart4.Text = "0"
+                                       n.TextBoxStop1.Text = "169" : n.TextBoxStop2.Text = "254" : n.TextBoxStop3.Text = "4" : n.TextBoxStop4.Text = "1"
+                                       n.Button2.PerformClick()
+                                   End Sub)
+        Assert.Contains("10 sent", log)
+        Assert.Matches("169\.254\.0\.1" & vbTab & "(?!00-00-00-00-00-00)([0-9A-F]{2}-){5}[0-9A-F]{2}", log)
     End Sub
 
     <Fact>

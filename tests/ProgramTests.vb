@@ -85,6 +85,7 @@ Public Class ProgramTests
         Dim body As String = Text.Encoding.ASCII.GetString(data, 16, data.Length - 16)
         Assert.Contains("P9=169&P10=254&P11=3&P12=11&", body)
         Assert.Contains("&P228=1&", body)
+        Assert.Equal("1", DeviceState(tel, "config", "228"))
     End Sub
 
     <Fact>
@@ -108,6 +109,7 @@ Public Class ProgramTests
         Next
         Assert.Equal(0, sum)
         Assert.StartsWith("P8=1&P9=" & octets(0) & "&P10=" & octets(1) & "&P11=" & octets(2) & "&P12=" & octets(3) & "&P50=0&gnkey=0b82", Text.Encoding.ASCII.GetString(data, 16, data.Length - 16))
+        Assert.Equal("0", DeviceState(tel, "config", "50"))
     End Sub
 
 End Class
