@@ -3,10 +3,13 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub RunLogIsSavedEncrypted()
-        ' An error's stack trace as the log's last line, wrapped at any width of the Log screen.
+        ' Stop HTTP Server before any start logs an error's stack trace; the log is shown at
+        ' several widths, so Mono wraps that line at its end at some of them.
         Ui(Sub()
                Forms.TUtil.tsRepair.PerformClick()
                Forms.Repair.btnHT503.PerformClick()
+               Forms.HT503.Button20.PerformClick()
+               Forms.HTTP.Dispose()
                Forms.TUtil.tsLogShow.PerformClick()
            End Sub)
         For width As Integer = 480 To 520 Step 2
