@@ -68,7 +68,7 @@ Public Class Encryption
             Catch ex As Exception
                 Log.Add("ERROR " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + vbCrLf)
                 Log.Add(ex.StackTrace + vbCrLf)
-                Return 0
+                Throw
             Finally
                 Log.Add("< " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + vbCrLf)
             End Try
@@ -135,7 +135,7 @@ Public Class Encryption
             Catch ex As Exception
                 Log.Add("ERROR " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + vbCrLf)
                 Log.Add(ex.StackTrace + vbCrLf)
-                Return 0
+                Throw
             Finally
                 Log.Add("< " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + vbCrLf)
             End Try
@@ -182,7 +182,7 @@ Public Class Encryption
         Catch ex As Exception
             Log.Add("ERROR " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + vbCrLf)
             Log.Add(ex.StackTrace + vbCrLf)
-            EncryptString = 0
+            Throw
         Finally
             Log.Add("< " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + vbCrLf)
         End Try
@@ -224,7 +224,7 @@ Public Class Encryption
         Catch ex As Exception
             Log.Add("ERROR " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + vbCrLf)
             Log.Add(ex.StackTrace + vbCrLf)
-            DecryptString = 0
+            Throw
         Finally
             Log.Add("< " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + vbCrLf)
         End Try

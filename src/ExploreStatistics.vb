@@ -16,6 +16,8 @@ Public Class ExploreStatistics
 
     Private masterDone As Boolean
     Private remoteDone As Boolean
+    Private masterReceived As String
+    Private remoteReceived As String
 
     Private Sub Install_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Assigning the WithEvents fields attaches the Handles methods below, so events are only
@@ -53,12 +55,14 @@ Public Class ExploreStatistics
                 ' The flag is cleared before Connect because SSH events can fire as soon as the
                 ' session starts, and a True set before this line would be overwritten.
                 Me.masterDone = False
+                Me.masterReceived = String.Empty
                 ' Set before Connect, together with login and prompt, so it is in place for this
                 ' session.
                 Me.MasterRadioSSH.Command = "mca-status" & vbLf
                 Me.MasterRadioSSH.Connect(Me.masterRadioIP)
-                ' masterDone is set only in the Finally of MasterRadioUpdate, so this loop runs
-                ' until the first received data has been handed to that method.
+                ' masterDone is set in the Finally of MasterRadioUpdate, so this loop runs until
+                ' the first received data has been handed to that method, or until the session
+                ' ends (a failed connect ends it too).
                 While (Not Me.masterDone)
                     Util.Wait(0.1)
                 End While
@@ -97,10 +101,12 @@ Public Class ExploreStatistics
     End Sub
 
     Private Sub MasterRadioSSH_DataReceived_Event(ByVal sender As Object, ByVal args As System.EventArgs) Handles MasterRadioSSH.DataReceivedEvent
-        ' The same received text goes to the session log and to the parser.
+        ' The received text goes to the session log; the parser reads all text received in this
+        ' session, so a later chunk without the keys keeps the values.
         Dim s As String = Me.MasterRadioSSH.Receive()
         Me.AddToText(vbCrLf & "MasterRadioSSH: " & s)
-        Me.MasterRadioUpdate(s)
+        Me.masterReceived &= s
+        Me.MasterRadioUpdate(Me.masterReceived)
     End Sub
 
     Private Delegate Sub UpdateMasterRadioDelegate(ByVal response As Object)
@@ -153,6 +159,7 @@ Public Class ExploreStatistics
             Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
 
             Log.Add("Master Radio Disconnected" & vbCrLf)
+            Me.masterDone = True
             Log.Add("< " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
             AddToText(vbCrLf & "MasterRadioSSH DISCONNECTED")
         End If
@@ -207,9 +214,10 @@ Public Class ExploreStatistics
                 Me.RemoteRadioSSH.Prompt = Me.radioPrompt
 
                 Me.remoteDone = False
+                Me.remoteReceived = String.Empty
                 Me.RemoteRadioSSH.Command = "mca-status" & vbLf
                 Me.RemoteRadioSSH.Connect(Me.remoteRadioIP)
-                ' remoteDone is set only in the Finally of RemoteRadioUpdate.
+                ' remoteDone is set in the Finally of RemoteRadioUpdate, or when the session ends.
                 While (Not Me.remoteDone)
                     Util.Wait(0.1)
                 End While
@@ -248,7 +256,8 @@ Public Class ExploreStatistics
     Private Sub RemoteRadioSSH_DataReceived_Event(ByVal sender As Object, ByVal args As System.EventArgs) Handles RemoteRadioSSH.DataReceivedEvent
         Dim s As String = Me.RemoteRadioSSH.Receive()
         Me.AddToText(vbCrLf & "RemoteRadioSSH: " & s)
-        Me.RemoteRadioUpdate(s)
+        Me.remoteReceived &= s
+        Me.RemoteRadioUpdate(Me.remoteReceived)
     End Sub
 
     Private Delegate Sub UpdateRemoteRadioDelegate(ByVal response As Object)
@@ -297,6 +306,7 @@ Public Class ExploreStatistics
             Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
 
             Log.Add("Remote Radio Disconnected" & vbCrLf)
+            Me.remoteDone = True
             Log.Add("< " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
             AddToText(vbCrLf & "RemoteRadioSSH DISCONNECTED")
         End If

@@ -74,9 +74,9 @@ Public Class ExploreTiming
             ' example, "12x" sends "ping -c 12" and "abc" sends "ping -c 0".
             str = SSH.MasterRadio.SendCommand("ping -c " & Val(MasterRadioToRemoteRadioCount.Text).ToString() & " " & remoteRadioIP)
 
-            ' Everything from the first "XS5" to the end of the reply is cut off. The reply must
-            ' contain "XS5": otherwise IndexOf returns -1 and Remove throws.
-            str = str.Remove(str.IndexOf("XS5"), str.Length - str.IndexOf("XS5"))
+            ' Everything from the first "XS5" to the end of the reply is cut off. A reply without
+            ' "XS5" (a timeout or failed login) is shown as it is.
+            If str.IndexOf("XS5") >= 0 Then str = str.Remove(str.IndexOf("XS5"), str.Length - str.IndexOf("XS5"))
             str = str.Replace(masterRadioIP, "Master Radio")
             str = str.Replace(masterTelIP, "Master IP Tel")
             str = str.Replace(remoteRadioIP, "Remote Radio")
@@ -109,7 +109,7 @@ Public Class ExploreTiming
 
             str = SSH.RemoteRadio.SendCommand("ping -c " & Val(RemoteRadioToMasterRadioCount.Text).ToString() & " " & masterRadioIP)
 
-            str = str.Remove(str.IndexOf("XS5"), str.Length - str.IndexOf("XS5"))
+            If str.IndexOf("XS5") >= 0 Then str = str.Remove(str.IndexOf("XS5"), str.Length - str.IndexOf("XS5"))
             str = str.Replace(masterRadioIP, "Master Radio")
             str = str.Replace(masterTelIP, "Master IP Tel")
             str = str.Replace(remoteRadioIP, "Remote Radio")
@@ -215,8 +215,9 @@ Public Class ExploreTiming
             ' radio-to-radio pings, it does not go through Val.
             proc.StartInfo.Arguments = "-n " + count + " " + ip
             proc.Start()
-            proc.WaitForExit()
+            ' The output is read before the wait, so a long run cannot fill the pipe and stall ping.
             unsortedStr = proc.StandardOutput.ReadToEnd()
+            proc.WaitForExit()
             ' Each bare LF becomes a CR/LF pair so the RichTextBox breaks lines the same way for
             ' any line ending.
             unsortedStr = unsortedStr.Replace(vbLf, vbNewLine)

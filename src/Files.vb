@@ -113,13 +113,14 @@ Public Class Files
             Dim lineArray2() As String = str2.ToString().Split(vbLf)
             Dim i As Integer
             ' Lines are paired by index over the first string only; extra lines in the second
-            ' string are never compared.
+            ' string are never compared, and a line the second string lacks compares as empty.
             For i = 0 To lineArray1.Length - 1
+                Dim line2 As String = If(i < lineArray2.Length, lineArray2(i), String.Empty)
                 ' Compare returns a nonzero Integer when the lines differ, which converts to True.
-                If String.Compare(lineArray1(i), lineArray2(i)) Then
+                If String.Compare(lineArray1(i), line2) Then
                     Log.Add("Line: " + i.ToString + vbCrLf)
                     Log.Add(Chr(9) & "Replaced: " & lineArray1(i).Trim + vbCrLf)
-                    Log.Add(Chr(9) & "With: " & lineArray2(i).Trim + vbCrLf)
+                    Log.Add(Chr(9) & "With: " & line2.Trim + vbCrLf)
                 End If
             Next
 

@@ -91,6 +91,9 @@ Partial Public Class HT503
         Catch ex As Exception
             Log.Add("ERROR " & MethodBase.GetCurrentMethod().Name.ToString & vbNewLine)
             Log.Add(ex.StackTrace & vbNewLine)
+            ' A failed step still releases the HTTP server and the telnet session.
+            HTTP.StopServer()
+            Telnet.Disconnect()
         Finally
             Log.Add("< " & MethodBase.GetCurrentMethod().Name.ToString + vbNewLine)
         End Try
@@ -169,6 +172,9 @@ Partial Public Class HT503
         Catch ex As Exception
             Log.Add("ERROR " & MethodBase.GetCurrentMethod().Name.ToString & vbNewLine)
             Log.Add(ex.StackTrace & vbNewLine)
+            ' A failed step still releases the HTTP server and the telnet session.
+            HTTP.StopServer()
+            Telnet.Disconnect()
         Finally
             Log.Add("< " & MethodBase.GetCurrentMethod().Name.ToString + vbNewLine)
         End Try
@@ -324,10 +330,9 @@ Partial Public Class HT503
 
 #Region " HT503 Upgrade Mode "
     ''' <summary>
-    ''' Button17 is also handled by ConfigCommit_Click, so one click on it runs both Config.Commit
-    ''' and Upgrade.Commit. Button33 runs only Upgrade.Commit.
+    ''' Button33 runs Upgrade.Commit; Button17, in the config group, is ConfigCommit_Click's.
     ''' </summary>
-    Private Sub Commit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click, Button33.Click
+    Private Sub Commit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         HT503Telnet.Upgrade.Commit()
     End Sub
     Private Sub Upgrade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click

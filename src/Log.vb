@@ -10,6 +10,7 @@ Public Class Log
     ''' </summary>
     Private defaultFilename As String = "Run Log - " & My.Application.Info.Title & " - " & Now.ToString("dd MMM yyyy hh-mm-ss tt") & ".ttxt"
     Private pad As Integer
+    Private failing As Boolean
 
     Private Sub Log_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' With HideSelection off, AppendText scrolls to the new text. With it on, the view stays
@@ -84,8 +85,13 @@ Public Class Log
             End If
 
         Catch ex As Exception
-            Me.Add("ERROR " & System.Reflection.MethodInfo.GetCurrentMethod.Name.ToString & vbCrLf)
-            Me.Add(ex.StackTrace & vbCrLf)
+            ' The error is written once: an Add that fails again while writing it stops there.
+            If Not failing Then
+                failing = True
+                Me.Add("ERROR " & System.Reflection.MethodInfo.GetCurrentMethod.Name.ToString & vbCrLf)
+                Me.Add(ex.StackTrace & vbCrLf)
+                failing = False
+            End If
 
         Finally
         End Try

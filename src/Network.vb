@@ -341,7 +341,7 @@ Public Class Network
     Function ListIPs() As String()
         Dim AddrIndex As Integer
         Dim IPAddressArray() As Net.IPAddress
-        ' Holds up to 11 addresses (indices 0 to 10); slots after the last address stay Nothing.
+        ' Holds at least 11 addresses (indices 0 to 10); slots after the last address stay Nothing.
         Dim TempAddressArray(10) As String
 
         '************************************************************************
@@ -356,6 +356,7 @@ Public Class Network
         ' GetHostEntry on the local host name returns the IPv4 and IPv6 addresses of all adapters.
         RevAddr = Net.Dns.GetHostEntry(strHostName) 'get all info about the machine
         IPAddressArray = RevAddr.AddressList
+        ReDim Preserve TempAddressArray(Math.Max(10, IPAddressArray.GetUpperBound(0)))
         For AddrIndex = 0 To IPAddressArray.GetUpperBound(0)
             Log.Add("IP Address " + AddrIndex.ToString + " : " + IPAddressArray(AddrIndex).ToString + vbCrLf)
             TempAddressArray(AddrIndex) = IPAddressArray(AddrIndex).ToString
@@ -429,7 +430,7 @@ Public Class Network
 
         For Each Dotaddr In ListIPs()
             If Dotaddr <> Nothing Then
-                If Dotaddr.Contains("169") Then
+                If Dotaddr.StartsWith("169.") Then
                     Return True
                 End If
             End If
@@ -491,8 +492,9 @@ Public Class Network
             P.StartInfo.FileName = "arp"
             P.StartInfo.Arguments = " -a"
             P.Start()
-            P.WaitForExit()
+            ' The output is read before the wait, so a table larger than the pipe cannot stall arp.
             Log.Add(P.StandardOutput.ReadToEnd().Trim() + vbCrLf)
+            P.WaitForExit()
 
             P.Close()
 
@@ -707,7 +709,7 @@ Public Class Network
 
         Catch ex As Exception
             MsgBox("EXCEPTION - Ping Request " + ex.ToString + vbCrLf)
-            Return 0
+            Return NetworkPingResponse
 
         End Try
 
@@ -741,6 +743,7 @@ Public Class Network
 
             Dim IPaddress As String
             Dim memCounter As PerformanceCounter
+            Dim Sent As Integer = 0
 
             Try
                 memCounter = New PerformanceCounter("Memory", "Available MBytes")
@@ -752,16 +755,22 @@ Public Class Network
                     ' PING_TIMEOUT is in milliseconds, so an unanswered address completes after
                     ' about half a second.
                     P.SendAsync(IPaddress, PING_TIMEOUT, IPaddress)
+                    Sent += 1
                     If (memCounter.RawValue < 600) Then 'SO when the computer memory gets low the program is throttled down
                         Util.Wait(1)
                         Log.Add("No memory ... wait" + vbCrLf)
                     End If
                 Next
-
+                memCounter.Dispose()
 
             Catch ex As Exception
                 MsgBox("EXCEPTION - Ping Request " + ex.ToString())
+                ' Only the pings that went out complete.
+                TotalPings = Sent
             End Try
+            ' An empty list, or replies that all came in while sending, leave no completion to end
+            ' the batch.
+            If ResponseCount >= TotalPings Then AllPingsDone = True
 
         End Sub
         Public Sub PingRequestCompleted(ByVal sender As Object, ByVal e As System.Net.NetworkInformation.PingCompletedEventArgs)
@@ -776,8 +785,9 @@ Public Class Network
                 LastOctet = Convert.ToInt16(ArgList(3))
                 ResponseCount += 1
 
-                TimeString = e.Reply.RoundtripTime
-                If (e.Reply.Status = System.Net.NetworkInformation.IPStatus.Success) Then
+                ' A ping that fails (the address cannot be reached at all) has an Error and no Reply.
+                If e.Error Is Nothing Then TimeString = e.Reply.RoundtripTime
+                If (e.Error Is Nothing AndAlso e.Reply.Status = System.Net.NetworkInformation.IPStatus.Success) Then
                     NetworkPingResponse.Add(e.UserState.ToString + " " + "true")
                 Else
                     NetworkPingResponse.Add(e.UserState.ToString + " " + "false")

@@ -57,7 +57,7 @@ Public Class SCP
 		Dim Base As String
 		fileLength = FileLen(localfile)
 		fileName = System.IO.Path.GetFileName(localfile)
-		Base = InStr(1, fileName, "\")
+		Base = InStrRev(fileName, "\")
 		If Base > 0 Then
 			fileName = Mid(fileName, Base + 1)
 		End If
@@ -119,7 +119,7 @@ Public Class SCP
 		FileClose(1)
 
 		If databuff > 0 Then
-			ReDim Preserve localbuffer(databuff)
+			ReDim Preserve localbuffer(databuff - 1)
 			wodSSH1.Send(localbuffer)
 		End If
 
@@ -127,9 +127,9 @@ Public Class SCP
 			Application.DoEvents()
 		Loop
 
-		Dim bt(1) As Byte
-		bt(0) = 13
-		bt(1) = 10
+		' A zero byte after the data tells the receiver the file was sent in full.
+		Dim bt(0) As Byte
+		bt(0) = 0
 
 		wodSSH1.Send(bt)
 		wodSSH1.SendEOF()
@@ -160,6 +160,8 @@ Public Class SCP
 		Log.Add("Remote file length " + bufSize.ToString + vbNewLine)
 
 		On Error GoTo 0
+		' Binary mode writes over an existing file without shortening it, so the old one goes first.
+		System.IO.File.Delete(CStr(localFile))
 		FileOpen(1, CStr(localFile), OpenMode.Binary, , , 1)
 		Log.Add("Download file .")
 		Do While bufSize > 0

@@ -120,8 +120,9 @@ Public Class Telnet
     End Sub
 
     Private Sub TelnetConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' The text box is passed unchecked. Connect's ping is the only test of the address.
-        Connect(TextBox1.Text)
+        ' The text boxes are passed unchecked. Connect's ping is the only test of the address; the
+        ' password box logs in as the adapter screens do.
+        HT503.HT503Telnet.Connect(TextBox1.Text, TextBox2.Text, ">")
     End Sub
     Private Sub TelnetIsConnected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If IsConnected() = True Then

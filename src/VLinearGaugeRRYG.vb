@@ -31,12 +31,12 @@ Public Class VLinearGaugeRRYG
 
     ''' <summary>
     ''' A value maps to row Range.Location.Y - value + RangeMax, one pixel per unit, so with
-    ''' RangeMax 100 and Range at Y 0, value 30 lands on row 70.
+    ''' RangeMax 100 and Range at Y 0, value 30 lands on row 70. The getters map the row back.
     ''' </summary>
     Public Property Level() As Integer
 
         Get
-            Return Me.Range.Location.Y
+            Return Me.Range.Location.Y - Val.Y1 + maxLimit
         End Get
 
         Set(ByVal value As Integer)
@@ -48,7 +48,7 @@ Public Class VLinearGaugeRRYG
     Public Property MinLevel() As Integer
 
         Get
-            Return Me.Min.Y1
+            Return Me.Range.Location.Y - Me.Min.Y1 + maxLimit
         End Get
 
         Set(ByVal value As Integer)
@@ -61,7 +61,7 @@ Public Class VLinearGaugeRRYG
     Public Property MaxLevel() As Integer
 
         Get
-            Return Me.Max.Y1
+            Return Me.Range.Location.Y - Me.Max.Y1 + maxLimit
         End Get
 
         Set(ByVal value As Integer)

@@ -89,9 +89,15 @@ Public Class BuildTests
                t.tbDecryptInFile.Text = "plain.tcfg"
                t.tbDecryptOutFile.Text = "again.cfg"
                t.btnDecryptFile.PerformClick()
+               ' A file that is not encrypted gives no output file.
+               IO.File.Delete("bad.cfg")
+               t.tbDecryptInFile.Text = "plain.cfg"
+               t.tbDecryptOutFile.Text = "bad.cfg"
+               t.btnDecryptFile.PerformClick()
            End Sub)
         Assert.DoesNotContain("P9=169", IO.File.ReadAllText("plain.tcfg"))
         Assert.Equal("P9=169" & vbLf, IO.File.ReadAllText("again.cfg"))
+        Assert.False(IO.File.Exists("bad.cfg"))
     End Sub
 
 End Class

@@ -29,6 +29,41 @@ Public Class ExploreTests
     End Sub
 
     <Fact>
+    Public Sub RadioToRadioPingOfARadioThatDoesNotLogInEnds()
+        Dim text As String = WithMasterRadioRefusingLogins(Function()
+                                                        Ui(Sub()
+                                                               Forms.TUtil.tsExplorePing.PerformClick()
+                                                               Forms.ExploreTiming.tbPing.Clear()
+                                                               Forms.ExploreTiming.btnMasterRadioToRemoteRadio.PerformClick()
+                                                           End Sub)
+                                                        Return Ui(Function() Forms.ExploreTiming.tbPing.Text)
+                                                    End Function)
+        Assert.Equal("0", text.Trim())
+    End Sub
+
+    ''' <summary>
+    ''' Runs action while the master radio refuses every login: it answers pings, and its SSH
+    ''' server (told to reread its config) denies each user.
+    ''' </summary>
+    Private Function WithMasterRadioRefusingLogins(Of T)(ByVal action As Func(Of T)) As T
+        Dim config As String = DevicePath("radio-" & Settings.MasterRadioIP, "sshd_config")
+        Dim saved As String = IO.File.ReadAllText(config)
+        IO.File.AppendAllText(config, "DenyUsers *" & vbLf)
+        Reload()
+        Try
+            Return action()
+        Finally
+            IO.File.WriteAllText(config, saved)
+            Reload()
+        End Try
+    End Function
+
+    Private Sub Reload()
+        Process.Start("kill", "-HUP " & DeviceState("radio-" & Settings.MasterRadioIP, "sshd.pid")).WaitForExit()
+        Threading.Thread.Sleep(1000)
+    End Sub
+
+    <Fact>
     Public Sub ThroughputFillsMinAverageAndMax()
         Ui(Sub()
                Forms.TUtil.tsExplorePing.PerformClick()
@@ -51,6 +86,19 @@ Public Class ExploreTests
             Assert.Matches("^[0-9]+$", Ui(Function() box.Text))
         Next
         Assert.True(Ui(Function() Forms.ExploreStatistics.btnMasterUpdate.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub StatisticsOfARadioThatDoesNotLogInEnd()
+        WithMasterRadioRefusingLogins(Function()
+                                   Ui(Sub()
+                                          Forms.TUtil.tsExploreStatistics.PerformClick()
+                                          Forms.ExploreStatistics.btnMasterUpdate.PerformClick()
+                                      End Sub)
+                                   Return True
+                               End Function)
+        Assert.True(Ui(Function() Forms.ExploreStatistics.btnMasterUpdate.Enabled))
+        Assert.Equal("", Ui(Function() Forms.ExploreStatistics.MasterLanRxBytes.Text))
     End Sub
 
     <Fact>

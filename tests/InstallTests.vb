@@ -11,7 +11,10 @@ Public Class InstallTests
         Assert.Equal(signal.ToString(), Ui(Function() Forms.Install.tbRemoteRadioSignal.Text))
         ' The gauge puts a level on row RangeMax - level of its 100-row range.
         Assert.Equal(-signal, Ui(Function() Forms.Install.gaugeRemoteRadio.Val.Y1))
-        Assert.Equal(-signal, Ui(Function() Forms.Install.gaugeRemoteRadio.MinLevel))
+        ' Each level reads back as the value it was set to.
+        Assert.Equal(signal, Ui(Function() Forms.Install.gaugeRemoteRadio.Level))
+        Assert.Equal(signal, Ui(Function() Forms.Install.gaugeRemoteRadio.MinLevel))
+        Assert.Equal(signal, Ui(Function() Forms.Install.gaugeRemoteRadio.MaxLevel))
     End Sub
 
     <Fact>

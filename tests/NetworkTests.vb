@@ -42,6 +42,23 @@ Public Class NetworkTests
     End Sub
 
     <Fact>
+    Public Sub PingRangeWithNothingToSendOrAnUnnamedAddressEnds()
+        Dim log As String = Logged(Sub()
+                                       Dim n = Forms.Network
+                                       ' A stop octet below its start, then an empty stop box.
+                                       n.TextBoxStart1.Text = "127" : n.TextBoxStart2.Text = "0" : n.TextBoxStart3.Text = "1" : n.TextBoxStart4.Text = "12"
+                                       n.TextBoxStop1.Text = "127" : n.TextBoxStop2.Text = "0" : n.TextBoxStop3.Text = "1" : n.TextBoxStop4.Text = "10"
+                                       n.Button2.PerformClick()
+                                       n.TextBoxStop4.Text = ""
+                                       n.Button2.PerformClick()
+                                       ' An address with no name, whose ping Mono cannot start.
+                                       n.TextBoxStart3.Text = "5" : n.TextBoxStop3.Text = "5" : n.TextBoxStop4.Text = "12"
+                                       n.Button2.PerformClick()
+                                   End Sub)
+        Assert.Equal(3, Text.RegularExpressions.Regex.Matches(log, "^0 sent", Text.RegularExpressions.RegexOptions.Multiline).Count)
+    End Sub
+
+    <Fact>
     Public Sub SetAddressesChangesTheLanInterface()
         Try
             Ui(Sub()

@@ -58,7 +58,8 @@ Public Class RepairTests
                s.Text3.Text = Settings.MasterRadioIP
                s.Text4.Text = "admin"
                s.Button2.PerformClick()
-               IO.File.Delete("scp-back.bin")
+               ' Downloaded over a larger file.
+               IO.File.WriteAllBytes("scp-back.bin", New Byte(9000) {})
                s.Text1.Text = "scp-back.bin"
                s.Button3.PerformClick()
            End Sub)
@@ -74,6 +75,8 @@ Public Class RepairTests
                Forms.Telnet.Button2.PerformClick()
            End Sub)
         Assert.True(Ui(Function() Forms.Telnet.CheckBox1.Checked))
+        ' Logged in: the adapter answers a command.
+        Assert.Equal(DeviceState("tel-" & Settings.MasterTelIP, "version"), Ui(Function() CStr(Global.TUtil.HT503.HT503Telnet.Status.Version())))
         Ui(Sub()
                Forms.Telnet.Button3.PerformClick()
                Forms.Telnet.Button2.PerformClick()
@@ -113,9 +116,15 @@ Public Class RepairTests
                                        f.btnEncryptString.PerformClick()
                                        f.tbDecryptInString.Text = f.tbEncryptOutString.Text
                                        f.btnDecryptString.PerformClick()
+                                       ' The diff of a second text with fewer lines.
+                                       f.tbInString.Text = "txpower=19" & vbLf & "channel=149"
+                                       f.tbOutString.Text = "txpower=12"
+                                       f.Button2.PerformClick()
                                    End Sub)
         Assert.Equal("channel=149" & vbLf & "txpower=12" & vbLf, IO.File.ReadAllText("replace-out.txt"))
         Assert.Contains("Replaced: txpower=19", log)
+        Assert.Contains("Replaced: channel=149", log)
+        Assert.DoesNotContain("ERROR StringDiff", log)
         Assert.NotEqual(Ui(Function() Forms.Files.tbEncryptInString.Text), Ui(Function() Forms.Files.tbEncryptOutString.Text))
         Assert.Equal(Ui(Function() Forms.Files.tbEncryptInString.Text), Ui(Function() Forms.Files.tbDecryptOutString.Text))
     End Sub
