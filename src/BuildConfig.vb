@@ -58,7 +58,6 @@ Public Class BuildConfig
     End Sub
 
     Private Sub ProgramLine()
-        Dim model As String = String.Empty
         Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString() & vbCrLf)
         Try
             TUtil.Status.Text = "Program Line ..."
@@ -205,7 +204,6 @@ Public Class BuildConfig
     End Sub
 
     Private Sub ProgramPhone()
-        Dim model As String = String.Empty
         Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString() & vbCrLf)
         Try
             TUtil.Status.Text = "Program Phone ..."

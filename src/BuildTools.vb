@@ -41,9 +41,7 @@ Public Class BuildTools
         ' Lets also put in a call to reset anyway to verify everything is good, if this is just a
         ' reset, we can wait for a cycle here or somthing.
 
-        Dim intf As String = String.Empty
-        ' Despite its name, this holds a dotted address, and it is what Reset receives.
-        Dim ipHex As String = My.Settings.ForcedResetIP
+        Dim resetIP As String = My.Settings.ForcedResetIP
 
         Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
         Try
@@ -65,7 +63,7 @@ Public Class BuildTools
                 ' Connects again on both paths, so Reset always runs on a new session, including
                 ' after a reboot.
                 HT503.HT503Telnet.Connect(ipAddress, password, ">")
-                HT503.HT503Telnet.Reset(ipHex)
+                HT503.HT503Telnet.Reset(resetIP)
             End If
         Catch ex As Exception
             ' Any failure in the sequence is logged with its stack trace and not rethrown, so the

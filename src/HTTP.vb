@@ -59,7 +59,7 @@ Public Class HTTP
         End Try
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HTTP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Log.Show()
     End Sub
 
@@ -77,7 +77,7 @@ Public Class HTTP
         Me.Button2.Enabled = False
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub HTTP_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
     End Sub
 
 End Class

@@ -20,7 +20,6 @@ Public Class Telnet
         ' *	Date        ::	   	11/01/2009			                                        *
         ' *																														*
         ' *********************************************************************************************
-        Dim sMsg As String = String.Empty
         Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
         Try
             ' When the ping fails nothing is attempted and only the entry and exit lines are

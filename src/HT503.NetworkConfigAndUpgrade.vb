@@ -1,6 +1,4 @@
 Option Explicit On
-Imports WeOnlyDo.Client
-Imports System.Reflection
 
 Partial Public Class HT503
     Inherits System.Windows.Forms.Form

@@ -1,9 +1,5 @@
 Option Explicit On
 
-Imports Microsoft.VisualBasic.PowerPacks
-Imports System.IO.Ports
-
-
 Partial Public Class HT503
     Inherits System.Windows.Forms.Form
 
@@ -24,9 +20,9 @@ Partial Public Class HT503
                         ' Enter is skipped if the device is already in upgrade mode, but Leave in
                         ' Finally still runs.
                         If Mode() <> "upgrade" Then Enter()
-                        Dim return_str As String = CStr(SendCommand(command, ">"))
+                        Dim response As String = SendCommand(command, ">")
                         ' Returns the text after "URL: " up to the next carriage return.
-                        Return Util.InfoFromString(return_str, attrib, vbCr)
+                        Return Util.InfoFromString(response, attrib, vbCr)
                     Catch ex As Exception
                         Log.Add("ERROR " & Reflection.MethodInfo.GetCurrentMethod.Name.ToString & vbCrLf)
                         Log.Add(ex.StackTrace & vbCrLf)
@@ -47,7 +43,7 @@ Partial Public Class HT503
                             Exit Property
                         End If
                         If Mode() <> "upgrade" Then Enter()
-                        Dim return_str As String = CStr(SendCommand(command + value, ">"))
+                        Dim response As String = SendCommand(command + value, ">")
                     Catch ex As Exception
                         Log.Add("ERROR " & Reflection.MethodInfo.GetCurrentMethod.Name.ToString & vbCrLf)
                         Log.Add(ex.StackTrace & vbCrLf)

@@ -1,8 +1,3 @@
-Imports System.Net.Mail
-Imports System.Net
-Imports Microsoft.VisualBasic.FileIO.FileSystem
-Imports System.Text.RegularExpressions
-
 Partial Public Class HT503
     Inherits System.Windows.Forms.Form
 
