@@ -19,7 +19,7 @@ Public Class Check
     Public telPrompt As String = ">"
     Private done As Boolean
 
-    Private Sub User_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Check_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -1,5 +1,4 @@
 Imports WeOnlyDo.Client
-Imports TUtil.Util
 
 Public Class ExploreStatistics
 
@@ -19,18 +18,18 @@ Public Class ExploreStatistics
     Private masterReceived As String
     Private remoteReceived As String
 
-    Private Sub Install_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ExploreStatistics_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Assigning the WithEvents fields attaches the Handles methods below, so events are only
         ' wired after the form has loaded.
         Me.MasterRadioSSH = New WeOnlyDo.Client.SSH
         Me.RemoteRadioSSH = New WeOnlyDo.Client.SSH
     End Sub
 
-    Private Sub Install_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub ExploreStatistics_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Util.Wait(1)
     End Sub
 
-    Private Sub MasterRadioStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMasterUpdate.Click
+    Private Sub MasterUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMasterUpdate.Click
         Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
         Try
             If Util.Ping(Me.masterRadioIP) Then
@@ -48,8 +47,8 @@ Public Class ExploreStatistics
                 Me.MasterRadioSSH.LicenseKey = "YOUR-WODSSH-LICENSE-KEY"
                 Me.MasterRadioSSH.Login = Me.user
                 Me.MasterRadioSSH.Password = Me.pass
-                Me.MasterRadioSSH.Encryption = 0
-                Me.MasterRadioSSH.Protocol = 4
+                Me.MasterRadioSSH.Encryption = WeOnlyDo.Client.SSH.EncryptionMethods.Automatic
+                Me.MasterRadioSSH.Protocol = WeOnlyDo.Client.SSH.SupportedProtocols.SSH2
                 Me.MasterRadioSSH.Prompt = Me.radioPrompt
 
                 ' The flag is cleared before Connect because SSH events can fire as soon as the
@@ -193,9 +192,9 @@ Public Class ExploreStatistics
     End Sub
 
     ''' <summary>
-    ''' Mirrors MasterRadioStart_Click for the remote radio, using remoteDone and RemoteRadioSSH.
+    ''' Mirrors MasterUpdate_Click for the remote radio, using remoteDone and RemoteRadioSSH.
     ''' </summary>
-    Private Sub RemoteRadioStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoteUpdate.Click
+    Private Sub RemoteUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoteUpdate.Click
         Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString & vbCrLf)
         Try
             If Util.Ping(Me.remoteRadioIP) Then
@@ -209,8 +208,8 @@ Public Class ExploreStatistics
                 Me.RemoteRadioSSH.LicenseKey = "YOUR-WODSSH-LICENSE-KEY"
                 Me.RemoteRadioSSH.Login = Me.user
                 Me.RemoteRadioSSH.Password = Me.pass
-                Me.RemoteRadioSSH.Encryption = 0
-                Me.RemoteRadioSSH.Protocol = 4
+                Me.RemoteRadioSSH.Encryption = WeOnlyDo.Client.SSH.EncryptionMethods.Automatic
+                Me.RemoteRadioSSH.Protocol = WeOnlyDo.Client.SSH.SupportedProtocols.SSH2
                 Me.RemoteRadioSSH.Prompt = Me.radioPrompt
 
                 Me.remoteDone = False

@@ -66,9 +66,8 @@ Public Class ExploreTiming
             ' and progress bar are visible.
             Update()
             Dim str As String
-            Dim firstConnect As String
 
-            firstConnect = SSH.MasterRadio.Connect(masterRadioIP, radioUser, radiopass, radioPrompt)
+            SSH.MasterRadio.Connect(masterRadioIP, radioUser, radiopass, radioPrompt)
 
             ' Val reads the leading digits of the count box and gives 0 when there are none. For
             ' example, "12x" sends "ping -c 12" and "abc" sends "ping -c 0".
@@ -103,9 +102,8 @@ Public Class ExploreTiming
             Update()
 
             Dim str As String
-            Dim firstConnect As String
 
-            firstConnect = SSH.RemoteRadio.Connect(remoteRadioIP, radioUser, radiopass, radioPrompt)
+            SSH.RemoteRadio.Connect(remoteRadioIP, radioUser, radiopass, radioPrompt)
 
             str = SSH.RemoteRadio.SendCommand("ping -c " & Val(RemoteRadioToMasterRadioCount.Text).ToString() & " " & masterRadioIP)
 
@@ -197,7 +195,7 @@ Public Class ExploreTiming
     ''' </summary>
     Private Sub Ping(ByVal ip As Object, ByVal count As Object)
         Dim proc As Process
-        Dim unsortedStr As String = String.Empty
+        Dim output As String = String.Empty
 
         Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod.Name.ToString & vbNewLine)
 
@@ -216,18 +214,18 @@ Public Class ExploreTiming
             proc.StartInfo.Arguments = "-n " + count + " " + ip
             proc.Start()
             ' The output is read before the wait, so a long run cannot fill the pipe and stall ping.
-            unsortedStr = proc.StandardOutput.ReadToEnd()
+            output = proc.StandardOutput.ReadToEnd()
             proc.WaitForExit()
             ' Each bare LF becomes a CR/LF pair so the RichTextBox breaks lines the same way for
             ' any line ending.
-            unsortedStr = unsortedStr.Replace(vbLf, vbNewLine)
+            output = output.Replace(vbLf, vbNewLine)
             ' Addresses are swapped for site names so the output reads by device rather than by
             ' address.
-            unsortedStr = unsortedStr.Replace(masterRadioIP, "Master Radio")
-            unsortedStr = unsortedStr.Replace(masterTelIP, "Master IP Tel")
-            unsortedStr = unsortedStr.Replace(remoteRadioIP, "Remote Radio")
-            unsortedStr = unsortedStr.Replace(remoteTelIP, "Remote Tel")
-            tbPing.AppendText(unsortedStr)
+            output = output.Replace(masterRadioIP, "Master Radio")
+            output = output.Replace(masterTelIP, "Master IP Tel")
+            output = output.Replace(remoteRadioIP, "Remote Radio")
+            output = output.Replace(remoteTelIP, "Remote Tel")
+            tbPing.AppendText(output)
             tbPing.Update()
             proc.Close()
             Log.Add("<Ping IP" & vbNewLine)

@@ -41,14 +41,13 @@ Public Class Program
     Const TelPhoneModemFileEncrypted As String = "Tel Remote Modem 2.0.0.0.tcfg"
 
     ''' <summary>
-    ''' Encrypted radio factory files. The DecryptFile calls repeat these names as literals.
+    ''' Encrypted radio factory files.
     ''' </summary>
     Const RadioMasterZipLine58FileEncrypted As String = "Radio Master ZipLine58 2.0.0.0.tcfg"
     Const RadioRemoteZipLine58FileEncrypted As String = "Radio Remote ZipLine58 2.0.0.0.tcfg"
 
     ''' <summary>
-    ''' Decrypted outputs written next to the encrypted files. Each name must match the literal
-    ''' output path in its DecryptFile call.
+    ''' Decrypted outputs written next to the encrypted files.
     ''' </summary>
     Const TelLineVoiceFaxFileDecrypted As String = "Tel Master VoiceFax 2.0.0.0.cfg"
     Const TelLineModemFileDecrypted As String = "Tel Master Modem 2.0.0.0.cfg"
@@ -71,9 +70,6 @@ Public Class Program
 
     Private Sub MasterRadioGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMasterRadioGet.Click
 
-        ' A local with the same value as the class constant. Connect uses this one.
-        Dim radioPrompt As String = "#"
-        Dim device As String = String.Empty
 
         ' Each handler writes "> name" on entry and "< name" in Finally, so the log brackets every
         ' operation, including failed ones.
@@ -185,11 +181,8 @@ Public Class Program
                 If System.IO.File.Exists(file) Then
 
                     ' Decrypt the file
-                    Encryption.DecryptFile(System.Windows.Forms.Application.UserAppDataPath + "\config\Radio Master ZipLine58 2.0.0.0.tcfg", System.Windows.Forms.Application.UserAppDataPath + "\config\Radio Master ZipLine58 2.0.0.0.cfg")
-                    ' The decrypt call above uses literal paths that match
-                    ' RadioMasterZipLine58FileEncrypted and RadioMasterZipLine58FileDecrypted.
-                    ' Renaming a constant means editing that call too. The .cfg output is
-                    ' overwritten on every run.
+                    Encryption.DecryptFile(Application.UserAppDataPath + "\config\" + RadioMasterZipLine58FileEncrypted, Application.UserAppDataPath + "\config\" + RadioMasterZipLine58FileDecrypted)
+                    ' The .cfg output is overwritten on every run.
                     file = Application.UserAppDataPath + "\config\" + RadioMasterZipLine58FileDecrypted
 
                     ' Check the IP
@@ -406,9 +399,6 @@ Public Class Program
     ''' </summary>
     Private Sub RemoteRadioGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoteRadioGet.Click
 
-        ' A local with the same value as the class constant. It is used for the remote Connect.
-        Dim radioPrompt As String = "#"
-        Dim device As String = String.Empty
 
         Log.Add("> " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + ControlChars.NewLine)
 
@@ -511,7 +501,7 @@ Public Class Program
                 If System.IO.File.Exists(file) Then
 
                     ' Decrypt the file
-                    Encryption.DecryptFile(System.Windows.Forms.Application.UserAppDataPath + "\config\Radio Remote ZipLine58 2.0.0.0.tcfg", System.Windows.Forms.Application.UserAppDataPath + "\config\Radio Remote ZipLine58 2.0.0.0.cfg")
+                    Encryption.DecryptFile(Application.UserAppDataPath + "\config\" + RadioRemoteZipLine58FileEncrypted, Application.UserAppDataPath + "\config\" + RadioRemoteZipLine58FileDecrypted)
                     file = Application.UserAppDataPath + "\config\" + RadioRemoteZipLine58FileDecrypted
 
                     ' Check the IP
@@ -739,7 +729,7 @@ Public Class Program
                         ' encrypted name, the Exists check below fails, and that name is reported.
                         If System.IO.File.Exists(pathToConfigFiles + file) = True Then
 
-                            Encryption.DecryptFile(System.Windows.Forms.Application.UserAppDataPath + "\config\Tel Master VoiceFax 2.0.0.0.tcfg", System.Windows.Forms.Application.UserAppDataPath + "\config\Tel Master VoiceFax 2.0.0.0.cfg")
+                            Encryption.DecryptFile(Application.UserAppDataPath + "\config\" + TelLineVoiceFaxFileEncrypted, Application.UserAppDataPath + "\config\" + TelLineVoiceFaxFileDecrypted)
                             file = TelLineVoiceFaxFileDecrypted
 
                         End If
@@ -753,7 +743,7 @@ Public Class Program
                         ' and the encrypted name is reported as missing.
                         If System.IO.File.Exists(pathToConfigFiles + file) = True Then
 
-                            Encryption.DecryptFile(System.Windows.Forms.Application.UserAppDataPath + "\config\Tel Master Modem 2.0.0.0.tcfg", System.Windows.Forms.Application.UserAppDataPath + "\config\Tel Master Modem 2.0.0.0.cfg")
+                            Encryption.DecryptFile(Application.UserAppDataPath + "\config\" + TelLineModemFileEncrypted, Application.UserAppDataPath + "\config\" + TelLineModemFileDecrypted)
                             file = TelLineModemFileDecrypted
 
                         End If
@@ -853,7 +843,6 @@ Public Class Program
         Dim myIP As String
         Dim file2upload As String = String.Empty
         Dim pathToConfigFiles As String = String.Empty
-        Dim device As String = String.Empty
 
         Log.Add("> " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + ControlChars.NewLine)
 
@@ -985,7 +974,7 @@ Public Class Program
                         ' encrypted name is reported as missing.
                         If System.IO.File.Exists(pathToConfigFiles + file) = True Then
 
-                            Encryption.DecryptFile(System.Windows.Forms.Application.UserAppDataPath + "\config\Tel Remote VoiceFax 2.0.0.0.tcfg", System.Windows.Forms.Application.UserAppDataPath + "\config\Tel Remote VoiceFax 2.0.0.0.cfg")
+                            Encryption.DecryptFile(Application.UserAppDataPath + "\config\" + TelPhoneVoiceFaxFileEncrypted, Application.UserAppDataPath + "\config\" + TelPhoneVoiceFaxFileDecrypted)
                             file = TelPhoneVoiceFaxFileDecrypted
 
                         End If
@@ -999,7 +988,7 @@ Public Class Program
                         ' encrypted name is reported as missing.
                         If System.IO.File.Exists(pathToConfigFiles + file) = True Then
 
-                            Encryption.DecryptFile(System.Windows.Forms.Application.UserAppDataPath + "\config\Tel Remote Modem 2.0.0.0.tcfg", System.Windows.Forms.Application.UserAppDataPath + "\config\Tel Remote Modem 2.0.0.0.cfg")
+                            Encryption.DecryptFile(Application.UserAppDataPath + "\config\" + TelPhoneModemFileEncrypted, Application.UserAppDataPath + "\config\" + TelPhoneModemFileDecrypted)
                             file = TelPhoneModemFileDecrypted
 
                         End If
@@ -1100,7 +1089,6 @@ Public Class Program
         Dim myIP As String
         Dim file2upload As String = String.Empty
         Dim pathToConfigFiles As String = String.Empty
-        Dim device As String = String.Empty
 
         Log.Add("> " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString + ControlChars.NewLine)
 

@@ -5,7 +5,7 @@
 Public Class SCP
 	Private wodSSH1 As WeOnlyDo.Client.SSH
 
-	Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub SCP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		Log.Show()
 	End Sub
 
@@ -100,7 +100,7 @@ Public Class SCP
 
 			FileGet(1, myChar, i)
 
-			localbuffer(databuff) = CByte(myChar)
+			localbuffer(databuff) = myChar
 			databuff += 1
 
 			If databuff >= 400 Then
@@ -110,9 +110,7 @@ Public Class SCP
 				' Waits until the client has no outgoing data left before the buffer is refilled.
 				Do Until wodSSH1.DataOut = 0
 					Application.DoEvents()
-					databuff = databuff
 				Loop
-				databuff = databuff
 			End If
 		Next
 
@@ -128,10 +126,10 @@ Public Class SCP
 		Loop
 
 		' A zero byte after the data tells the receiver the file was sent in full.
-		Dim bt(0) As Byte
-		bt(0) = 0
+		Dim zeroByte(0) As Byte
+		zeroByte(0) = 0
 
-		wodSSH1.Send(bt)
+		wodSSH1.Send(zeroByte)
 		wodSSH1.SendEOF()
 		Application.DoEvents()
 
@@ -139,24 +137,22 @@ Public Class SCP
 	End Sub
 
 	Private Sub ScpFileDownload(ByVal localFile)
-		Dim inp As String
-		Dim j As Byte()
-		Dim w(0) As Byte
-		w(0) = 0
+		Dim header As String
+		Dim received As Byte()
+		Dim zeroByte(0) As Byte
+		zeroByte(0) = 0
 		' The zero byte asks the sender for the header, such as "C0644 2048 system.cfg", whose
 		' second field is the length.
-		wodSSH1.Send(w)
+		wodSSH1.Send(zeroByte)
 		wodSSH1.Blocking = True
-		inp = wodSSH1.WaitFor(vbLf)
-		Dim a() As String = Split(inp, " ")
+		header = wodSSH1.WaitFor(vbLf)
+		Dim headerFields() As String = Split(header, " ")
 		Dim bufSize As Integer
-		bufSize = System.Math.Round(Val(a(1)))
+		bufSize = System.Math.Round(Val(headerFields(1)))
 		Dim i
-		Dim res
-		Dim z As Integer
-		res = 1
+		Dim lastIndex As Integer
 		' Acknowledges the header so the file data starts.
-		wodSSH1.Send(w)
+		wodSSH1.Send(zeroByte)
 		Log.Add("Remote file length " + bufSize.ToString + vbNewLine)
 
 		On Error GoTo 0
@@ -165,17 +161,16 @@ Public Class SCP
 		FileOpen(1, CStr(localFile), OpenMode.Binary, , , 1)
 		Log.Add("Download file .")
 		Do While bufSize > 0
-			j = wodSSH1.ReceiveData
-			z = UBound(j)
+			received = wodSSH1.ReceiveData
+			lastIndex = UBound(received)
 			Log.Add(".")
-			Debug.Print("Received " & CStr(z) & " bytes")
-			' Limits the write to the bytes still owed: 15 received with 10 remaining gives z = 9,
-			' writing 10.
-			If z > bufSize - 1 Then z = bufSize - 1
-			Debug.Print("Need " & CStr(z) & " bytes")
-			For i = 0 To z
-				FilePut(1, j(i))
-				res += 1
+			Debug.Print("Received " & CStr(lastIndex) & " bytes")
+			' Limits the write to the bytes still owed: 15 received with 10 remaining gives
+			' lastIndex = 9, writing 10.
+			If lastIndex > bufSize - 1 Then lastIndex = bufSize - 1
+			Debug.Print("Need " & CStr(lastIndex) & " bytes")
+			For i = 0 To lastIndex
+				FilePut(1, received(i))
 				bufSize -= 1
 				Application.DoEvents()
 			Next
@@ -183,7 +178,7 @@ Public Class SCP
 
 		FileClose(1)
 		Application.DoEvents()
-		wodSSH1.Send(w)
+		wodSSH1.Send(zeroByte)
 		wodSSH1.SendEOF()
 		Application.DoEvents()
 
@@ -248,9 +243,8 @@ Public Class SCP
 
 	Public Sub Config(ByVal ip, ByVal user, ByVal pass, ByVal newFile)
 		wodSSH2 = New WeOnlyDo.Client.SSH
-		Dim tmp As String
+		Dim newIP As String = String.Empty
 		Dim res As String = String.Empty
-		tmp = String.Empty
 
 		Log.Add("> " & System.Reflection.MethodBase.GetCurrentMethod.Name.ToString & vbNewLine)
 		Try
@@ -269,8 +263,8 @@ Public Class SCP
 
 			' The radio comes back on the address in the new config file, so that address is
 			' pinged.
-			tmp = Files.IPFromRadioConfigFile(newFile)
-			Util.WaitForPingFrom(tmp, 1, 1)
+			newIP = Files.IPFromRadioConfigFile(newFile)
+			Util.WaitForPingFrom(newIP, 1, 1)
 
 		Catch ex As Exception
 			Log.Add("ERROR " & System.Reflection.MethodBase.GetCurrentMethod.Name.ToString & vbNewLine)
