@@ -190,7 +190,7 @@ Public Class Encryption
     End Function
 
     Public Function DecryptString(ByVal instring) As String
-        Dim decryptText, plaintext As String
+        Dim decryptText, cipherText As String
         Dim passPhrase, saltValue, hashAlgorithm, initVector As String
         decryptText = String.Empty
         Dim passwordIterations As Integer
@@ -199,7 +199,7 @@ Public Class Encryption
 
         Try
 
-            plaintext = instring
+            cipherText = instring
 
             passPhrase = "PASSPHRASE_PLACEHOLDER"
             saltValue = "SALT_PLACEHOLDER"
@@ -209,7 +209,7 @@ Public Class Encryption
             keySize = 256
 
             Log.Add("Decrypting from string """ + instring.substring(0, 10) + " ...""" + vbCrLf)
-            decryptText = Rijndael.Decrypt(plaintext, _
+            decryptText = Rijndael.Decrypt(cipherText, _
                                             passPhrase, _
                                             saltValue, _
                                             hashAlgorithm, _

@@ -348,8 +348,6 @@ Public Class Network
         Log.Add(">ListIPs" + vbCrLf)
         '************************************************************************
         Dim strHostName As String
-        Dim strIPAddress As String
-        Dim strReverseLookup As String
         Dim RevAddr As Net.IPHostEntry
 
         strHostName = System.Net.Dns.GetHostName()
@@ -677,9 +675,6 @@ Public Class Network
         Dim d As Integer
 
         Dim IPList As New List(Of String)
-        Dim TempString As String
-        Dim IPLowerLimit As Integer = 0
-        Dim IPHigherLimit As Integer = 255
         Dim Dot As String = "."
         Try
             ' The shared list is cleared at the start of each run and returned by reference, so a

@@ -38,7 +38,7 @@ Partial Class TUtil
         Me.tsRepair = New System.Windows.Forms.ToolStripButton
         Me.tsBuild = New System.Windows.Forms.ToolStripDropDownButton
         Me.tsBuildConfig = New System.Windows.Forms.ToolStripMenuItem
-        Me.tbBuildProfile = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsBuildProfile = New System.Windows.Forms.ToolStripMenuItem
         Me.tsBuildTools = New System.Windows.Forms.ToolStripMenuItem
         Me.tsLog = New System.Windows.Forms.ToolStripDropDownButton
         Me.tsLogShow = New System.Windows.Forms.ToolStripMenuItem
@@ -168,7 +168,7 @@ Partial Class TUtil
         'tsBuild
         '
         Me.tsBuild.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.tsBuild.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsBuildConfig, Me.tbBuildProfile, Me.tsBuildTools})
+        Me.tsBuild.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsBuildConfig, Me.tsBuildProfile, Me.tsBuildTools})
         Me.tsBuild.Image = CType(resources.GetObject("tsBuild.Image"), System.Drawing.Image)
         Me.tsBuild.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsBuild.Name = "tsBuild"
@@ -182,11 +182,11 @@ Partial Class TUtil
         Me.tsBuildConfig.Size = New System.Drawing.Size(116, 22)
         Me.tsBuildConfig.Text = "Config"
         '
-        'tbBuildProfile
+        'tsBuildProfile
         '
-        Me.tbBuildProfile.Name = "tbBuildProfile"
-        Me.tbBuildProfile.Size = New System.Drawing.Size(116, 22)
-        Me.tbBuildProfile.Text = "Profile"
+        Me.tsBuildProfile.Name = "tsBuildProfile"
+        Me.tsBuildProfile.Size = New System.Drawing.Size(116, 22)
+        Me.tsBuildProfile.Text = "Profile"
         '
         'tsBuildTools
         '
@@ -321,7 +321,7 @@ Partial Class TUtil
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tsBuild As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents tsBuildConfig As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents tbBuildProfile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsBuildProfile As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsBuildTools As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsExplore As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents tsExplorePing As System.Windows.Forms.ToolStripMenuItem

@@ -175,7 +175,7 @@ Public Class TUtil
         BuildConfig.Show()
     End Sub
 
-    Private Sub BuildInputs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbBuildProfile.Click
+    Private Sub BuildInputs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBuildProfile.Click
         Me.Size = New System.Drawing.Size(BuildInputs.Size.Width, BuildInputs.Size.Height + ToolStrip.Size.Height + StatusStrip.Size.Height)
         BuildInputs.MdiParent = Me
         BuildInputs.BringToFront()

@@ -3,7 +3,7 @@ Public Class BuildTests
 
     Private Sub Profile(ByVal fill As Action(Of Global.TUtil.BuildInputs))
         Ui(Sub()
-               Forms.TUtil.tbBuildProfile.PerformClick()
+               Forms.TUtil.tsBuildProfile.PerformClick()
                fill(Forms.BuildInputs)
                Forms.TUtil.tsBuildConfig.PerformClick()
            End Sub)
